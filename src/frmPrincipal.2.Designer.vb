@@ -1,0 +1,54 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents frFacturacion As Panel
+    Friend WithEvents cmdInventarioFacturacion As Button
+    Friend WithEvents cmdEntradaFacturacion As Button
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label5 As Label
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents cmdAgenda As Button
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents Button14 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents cmdProveedores As Button
+    Friend WithEvents cmdProductos As Button
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Button7 As Button
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents cmdEntrada As Button
+    Friend WithEvents cmdRegularizacion As Button
+    Friend WithEvents cmdInventario As Button
+    Friend WithEvents Button15 As Button
+    Friend WithEvents frEntrada As Panel
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button10 As Button
+    Friend WithEvents cmdPedidos As Button
+    Friend WithEvents cmdHistorico As Button
+    Friend WithEvents cmdMovimientos As Button
+    Friend WithEvents cmdDevVentas As Button
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Label3 As Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmStockBase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents fr_cabecera As Panel
+    Friend WithEvents lblTitulo As Label
+    Friend WithEvents fr_botones As Panel
+    Friend WithEvents frBotones As Panel
+    Friend WithEvents cmdCancelar As Button
+    Friend WithEvents cmdAceptar As Button
+    Friend WithEvents cmdComenzarInventario As Button
+    Friend WithEvents cmdAyuda As Button
+    Friend WithEvents cmd_Salir As Button
+    Friend WithEvents frHijo As Panel
+    Friend WithEvents frDatos As Panel
+    Friend WithEvents Label14 As Label
+    Friend WithEvents lblEntrada As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents lblUd As Label
+    Friend WithEvents text_Unidades As TextBox
+    Friend WithEvents txtCoste As TextBox
+    Friend WithEvents txtStocActual As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents txtProveedor As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents txtNomProd As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents panelProveedor As PanelTactil.PanelTactil
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label13 As Label
+    Friend WithEvents cmdBuscarCodigo As Button
+    Friend WithEvents cmdLimpiarCodigo As Button
+    Friend WithEvents Label4 As Label
+    Friend WithEvents txtCodigo As TextBox
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents cmdBuscarNombre As Button
+    Friend WithEvents cmdLimpiarNombre As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents txtnombre As TextBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents grid_Stock As DataGridView
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents lblPrecioActual As Label
+    Friend WithEvents txtPrecio As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents lblCosteActual As Label
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents GroupBox1 As GroupBox
+End Class
