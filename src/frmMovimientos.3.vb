@@ -7,6 +7,20 @@ Partial Public Class frmMovimientos
 
 #Region "Variables generales para listados"
     Private Shared _defaultInstance As frmMovimientos
+
+    ''' <summary>
+    ''' One window: a new one is built only after the last one was closed.
+    ''' </summary>
+    Public Shared ReadOnly Property Instance As frmMovimientos
+        Get
+            If _defaultInstance Is MovementsFormHolder.MovementsForm Then
+                _defaultInstance = New frmMovimientos
+            Else
+                _defaultInstance.Activate()
+            End If
+            Return _defaultInstance
+        End Get
+    End Property
 #End Region
 
 #Region "Botones generales"
@@ -51,11 +65,11 @@ Partial Public Class frmMovimientos
         txtTotal.Text = FormatNumber(totalStock, Me.numDecimales)
 
     End Sub
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         _defaultInstance = MovementsFormHolder.MovementsForm
     End Sub
 
-    Private Sub ApplyButtonColors(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyButtonColors(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmdEntradas.BackColor = Color.FromArgb(255, 253, 208)
         cmdVentas.BackColor = Color.WhiteSmoke
         cmdDevVentas.BackColor = Color.Honeydew

@@ -103,7 +103,7 @@ Partial Class frmMovimientos
         Me.lblNomProducto.Name = "lblNomProducto"
         Me.lblNomProducto.Size = New System.Drawing.Size(544, 20)
         Me.lblNomProducto.TabIndex = 17
-        Me.lblNomProducto.Tag = "permisosEmpleado"
+        Me.lblNomProducto.Tag = App.ConstantesComunes.Todos
         Me.lblNomProducto.Text = "Producto"
         Me.lblNomProducto.Visible = False
         '

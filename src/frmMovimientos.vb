@@ -12,6 +12,11 @@ Partial Public Class frmMovimientos
     Dim _dynamicButtons As List(Of Button)
     Public numDecimales As Integer
 
+    Public Sub New()
+        InitializeComponent()
+        _dynamicButtons = New List(Of Button)
+    End Sub
+
     Sub CargarDatosIniciales()
         Dim dtrInfoSistema As DataTableReader
 

@@ -35,7 +35,7 @@ Partial Public Class frmPrincipal
         AppGlobals.Database = _bd
         AppGlobals.Utilities = _ut
         AppGlobals.Permissions = _empleadoAcceso
-        iniciarMenu()
+        InitializeComponent()
 
         Dim cambiarTamaño As New Redimensionar.Redimensionar
         ' Scales every control from the form's designed size to the primary screen's working area,
@@ -57,7 +57,7 @@ Partial Public Class frmPrincipal
         AppGlobals.Utilities = New Utilidades1(AppGlobals.Database.conexion, Language.obtenerLiteral(16817), Language.obtenerLiteral(16838), AppGlobals.AppTitle, Application.StartupPath)
         AppGlobals.Permissions = New PermisosEmpleado.PermisosEmpleado(CStr(0717), Language.obtenerLiteral(16859))
 
-        iniciarMenu()
+        InitializeComponent()
 
         Dim cambiarTamaño As New Redimensionar.Redimensionar
         cambiarTamaño.CambiarTamaño(Me, Me.Width, Me.Height, Screen.PrimaryScreen.WorkingArea.Width, Screen.PrimaryScreen.WorkingArea.Height)

@@ -94,6 +94,14 @@ Public Class frmPrincipalSolver
         _f = Nothing
     End Sub
 
+    ''' <summary>
+    ''' The entry sub-panel starts hidden over the option grid, in Panel6's place.
+    ''' </summary>
+    Private Sub cofigurarVistas()
+        frEntrada.Location = Panel6.Location
+        frEntrada.Visible = False
+    End Sub
+
     Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs) Handles Panel4.Paint, Panel3.Paint
 
     End Sub

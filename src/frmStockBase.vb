@@ -115,6 +115,17 @@ Partial Public Class frmStockBase
 
     End Sub
 
+    ''' <summary>
+    ''' Scales the form to the screen and colours it.
+    ''' </summary>
+    Private Sub lanzarPrincipal()
+        Dim objRedimensionar As New Redimensionar.Redimensionar
+        objRedimensionar.CambiarTamaño(Me, Me.Width, Me.Height, Screen.PrimaryScreen.WorkingArea.Width, Screen.PrimaryScreen.WorkingArea.Height)
+
+        Dim objColorear As New Redimensionar.Colorear(App.AppGlobals.Database.conexion, App.AppGlobals.Utilities.disco_num, App.AppGlobals.Utilities.proc)
+        objColorear.ColorearFormulario(Me)
+    End Sub
+
 #End Region
 
 
