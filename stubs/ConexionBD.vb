@@ -24,8 +24,12 @@ Namespace Global.ConexionBD
             Return bd
         End Function
 
+        ''' <summary>
+        ''' An empty statement runs nothing and gives an empty table.
+        ''' </summary>
         Public Function ConsultaBD_DataTable(ByVal consulta As String) As DataTable
             Dim tabla As New DataTable
+            If String.IsNullOrWhiteSpace(consulta) Then Return tabla
             Using orden As New SqliteCommand(consulta, conexion)
                 Using lector As SqliteDataReader = orden.ExecuteReader()
                     tabla.Load(lector)
@@ -90,6 +94,7 @@ Namespace Global.ConexionBD
         End Function
 
         Private Function Ejecutar(ByVal instruccion As String, ByVal ParamArray valores As String()) As Integer
+            If String.IsNullOrWhiteSpace(instruccion) Then Return 0
             Using orden As New SqliteCommand(instruccion, conexion)
                 For i As Integer = 0 To valores.Length - 1
                     orden.Parameters.AddWithValue("@p" & i, valores(i))

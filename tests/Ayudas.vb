@@ -18,7 +18,7 @@ Public Module Ayudas
     ''' </summary>
     Public Sub NuevaBase(ByVal ParamArray sentencias As String())
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
+            f.Close()
         Next
         SqliteConnection.ClearAllPools()
         IO.File.Delete(Fichero)
