@@ -128,12 +128,12 @@ Partial Public Class frmStockBase
         txtnombre.Text = ""
     End Sub
 
-    Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtnombre.KeyPress
+    Private Sub HandleKeyPress(sender As Object, e As KeyEventArgs) Handles txtnombre.KeyDown
         'F4
-        If e.KeyChar = Convert.ToChar(Keys.F4) Then
+        If e.KeyCode = Keys.F4 Then
             SearchByName(sender, New System.EventArgs)
             'F7
-        ElseIf e.KeyChar = Convert.ToChar(Keys.F7) Then
+        ElseIf e.KeyCode = Keys.F7 Then
             ClearNameText(sender, New System.EventArgs)
         End If
     End Sub

@@ -26,13 +26,13 @@ Partial Public Class frmStockBase
     Private Sub SearchByCodigoClick(sender As Object, e As EventArgs) Handles cmdBuscarCodigo.Click
         LoadStockGrid(tipo_buscar.cod, txtCodigo.Text)
     End Sub
-    Private Sub OnCodigoKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo.KeyPress
+    Private Sub OnCodigoKeyPress(sender As Object, e As KeyEventArgs) Handles txtCodigo.KeyDown
 
-        Select Case e.KeyChar
-            Case Convert.ToChar(Keys.Enter)
+        Select Case e.KeyCode
+            Case Keys.Enter
                 SearchByCodigoClick(sender, New System.EventArgs)
                 Exit Sub
-            Case Convert.ToChar(Keys.Delete)
+            Case Keys.Delete
                 ClearCodigoClick(sender, New System.EventArgs)
                 Exit Sub
         End Select

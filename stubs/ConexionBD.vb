@@ -43,12 +43,12 @@ Namespace Global.ConexionBD
         End Function
 
         ''' <summary>
-        ''' Values come joined with commas (a trailing one included) and fill the table's columns
-        ''' in order, or those of campos when it names them.
+        ''' Values come joined with commas (a trailing one included) and fill, in order, the
+        ''' table's last columns, or those that campos names.
         ''' </summary>
         Public Function Insert_BD_Local(ByVal tabla As String, ByVal valores As String, ByVal campos As String) As Integer
             Dim datos As String() = Separar(valores)
-            Dim columnas As String() = If(campos = "", ColumnasDe(tabla), campos.Split(","c))
+            Dim columnas As String() = If(campos = "", ColumnasDe(tabla, datos.Length), campos.Split(","c))
             Dim marcas As New List(Of String)
             For i As Integer = 0 To datos.Length - 1
                 marcas.Add("@p" & i)
@@ -57,12 +57,12 @@ Namespace Global.ConexionBD
         End Function
 
         ''' <summary>
-        ''' Sets the table's first columns, in order, to the comma-joined values on the rows that
+        ''' Sets the table's last columns, in order, to the comma-joined values on the rows that
         ''' condicion selects.
         ''' </summary>
         Public Function Update_BD_Local(ByVal tabla As String, ByVal valores As String, ByVal condicion As String) As Integer
             Dim datos As String() = Separar(valores)
-            Dim columnas As String() = ColumnasDe(tabla)
+            Dim columnas As String() = ColumnasDe(tabla, datos.Length)
             Dim asignaciones As New List(Of String)
             For i As Integer = 0 To datos.Length - 1
                 asignaciones.Add(columnas(i) & " = @p" & i)
@@ -103,12 +103,12 @@ Namespace Global.ConexionBD
             End Using
         End Function
 
-        Private Function ColumnasDe(ByVal tabla As String) As String()
+        Private Function ColumnasDe(ByVal tabla As String, ByVal cuantas As Integer) As String()
             Dim nombres As New List(Of String)
             For Each fila As DataRow In ConsultaBD_DataTable("PRAGMA table_info(" & tabla & ")").Rows
                 nombres.Add(fila("name").ToString)
             Next
-            Return nombres.ToArray()
+            Return nombres.Skip(nombres.Count - cuantas).ToArray()
         End Function
 
         Private Shared Function Separar(ByVal valores As String) As String()
