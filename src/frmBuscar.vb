@@ -147,7 +147,7 @@ Public Class frmBuscar
         Dim valor As String
 
         If p.Valor Is Nothing Then
-            valor = "Todos"
+            valor = "0"
         Else
             Dim P5 As AppGlobals.ValuePair = p.Valor
             valor = P5.FirstValue

@@ -228,7 +228,7 @@ Partial Public Class frmMovimientos
         For Each row As DataGridViewRow In gridStock.Rows
             Dim Ejemplo As New DatosListados
 
-            Ejemplo.Numerico3 = row.Cells("Unidades").Value
+            Ejemplo.Numerico3 = row.Cells("Cantidad").Value
             Ejemplo.Fecha1 = row.Cells("Fecha").Value
             Ejemplo.Texto1 = row.Cells("Tipo").Value
             Ejemplo.Numerico1 = row.Cells("Albaran").Value
@@ -238,7 +238,7 @@ Partial Public Class frmMovimientos
             ' A DBNull supplier delivery note becomes an empty string.
             Ejemplo.Texto3 = IIf(IsDBNull(row.Cells("Albarán Prov").Value), "", row.Cells("Albarán Prov").Value)
             ' Observations get a "- " prefix only when they are not empty.
-            Ejemplo.Texto4 = IIf(row.Cells("Observaciones").Value = "", "", "- " & row.Cells("Observaciones").Value)
+            Ejemplo.Texto4 = IIf(row.Cells("observacion").Value = "", "", "- " & row.Cells("observacion").Value)
             Ejemplo.Texto35 = PendingText
             Ejemplo.Texto34 = DraftText
             Ejemplo.Texto33 = TitleText
