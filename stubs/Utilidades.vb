@@ -8,22 +8,16 @@ Namespace Global.Utilidades
 
         Public disco_num As String
         Public proc As String
-        Private _conexion As SqliteConnection
+        Private _bd As ConexionBD.ConexionBD
 
         Public Sub New(ByVal conexion As SqliteConnection, ByVal disco As String, ByVal procesador As String, ByVal placaBase As String, ByVal ruta As String)
-            _conexion = conexion
+            _bd = New ConexionBD.ConexionBD With {.conexion = conexion}
             disco_num = disco
             proc = procesador
         End Sub
 
         Public Function ConsultaBD_DataTableReader(ByVal consulta As String) As DataTableReader
-            Dim tabla As New DataTable
-            Using orden As New SqliteCommand(consulta, _conexion)
-                Using lector As SqliteDataReader = orden.ExecuteReader()
-                    tabla.Load(lector)
-                End Using
-            End Using
-            Return tabla.CreateDataReader()
+            Return _bd.ConsultaBD_DataTableReader(consulta)
         End Function
 
         ''' <summary>
