@@ -176,8 +176,8 @@ Partial Public Class frmStockBase
         Dim fila As DataGridViewRow
         For Each fila In grid_Stock.Rows
             ' Runs after binding because rows exist only once DataSource is set. Needs a codigo
-            ' column in the result and a StockHIJO column in the grid.
-            fila.Cells.Item("StockHIJO").Value = BuildUbicacionText(CLng(fila.Cells("codigo").Value))
+            ' column in the result and an Ubicacion column in the grid.
+            fila.Cells.Item("Ubicacion").Value = BuildUbicacionText(CLng(fila.Cells("codigo").Value))
         Next
 
     End Sub

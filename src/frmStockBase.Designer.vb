@@ -787,13 +787,13 @@ Partial Class frmStockBase
         DataGridViewCellStyle5.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.grid_Stock.DefaultCellStyle = DataGridViewCellStyle5
         Me.grid_Stock.GridColor = System.Drawing.Color.WhiteSmoke
-        Me.grid_Stock.Location = New System.Drawing.Point(1, 30)
+        Me.grid_Stock.Location = New System.Drawing.Point(1, 66)
         Me.grid_Stock.Name = "grid_Stock"
         Me.grid_Stock.ReadOnly = True
         Me.grid_Stock.RowHeadersVisible = False
         Me.grid_Stock.RowTemplate.Height = 18
         Me.grid_Stock.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.grid_Stock.Size = New System.Drawing.Size(378, 385)
+        Me.grid_Stock.Size = New System.Drawing.Size(378, 349)
         Me.grid_Stock.TabIndex = 17
         '
         'Label24

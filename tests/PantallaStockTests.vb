@@ -83,7 +83,7 @@ Public Class PantallaStockTests
     Public Sub CadaFilaMuestraSuUbicacion()
         Dim pantalla As frmStockBase = Abrir(1)
         pantalla.cmdBuscarNombre.PerformClick()
-        Assert.Equal({"12-B-A", "", "3--C"}, pantalla.grid_Stock.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("StockHIJO").Value.ToString).ToArray())
+        Assert.Equal({"12-B-A", "", "3--C"}, pantalla.grid_Stock.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Ubicacion").Value.ToString).ToArray())
     End Sub
 
     <Fact>
