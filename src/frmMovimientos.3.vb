@@ -41,7 +41,7 @@ Partial Public Class frmMovimientos
         frStockActual.Location = gridStock.Location
         frStockActual.Size = gridStock.Size
 
-        ' This hides the movements grid and Button4 while the stock panel is shown.
+        ' This hides the movements grid, and the stock panel is shown just below.
         UpdateGridVisibility()
 
         frStockActual.Visible = True
@@ -115,8 +115,8 @@ Partial Public Class frmMovimientos
     Private Sub UpdateGridVisibility()
 
         gridStock.Visible = False
-        frStockActual.Visible = True
-        Button4.Visible = False
+        frStockActual.Visible = False
+        Button4.Visible = True
     End Sub
     Sub FilterRowsByColumn(ByVal valor As String, ByVal NombreCampo As String, ByVal dg As DataGridView)
         If dg.Columns.Contains(NombreCampo) Then

@@ -23,7 +23,7 @@ INSERT INTO stock VALUES (101, 101, 'Tornillos 4mm', 'Tornillos 4mm', 'P1', 'Sum
 INSERT INTO ubicaciones VALUES (101, '12', 'A', 'B', 1, 1), (103, '3', 'C', NULL, 1, 1);
 
 -- Movements screen (frmMovimientos) and product search (frmBuscar)
-CREATE TABLE productos (id_producto INTEGER, nombre_producto TEXT, precio_medio REAL, precio_ultimo_producto REAL);
+CREATE TABLE productos (id_producto INTEGER, nombre_producto TEXT, precio_medio DOUBLE, precio_ultimo_producto DOUBLE);
 CREATE TABLE pa_maestro (codmaestro INTEGER, nombre TEXT);
 CREATE TABLE pa_sector (codsec INTEGER, nombre TEXT);
 CREATE TABLE st_stock (codart INTEGER, codgsec INTEGER, cantidad REAL, stockprevio INTEGER);

@@ -24,12 +24,12 @@ Public Class MovimientosTests
     End Sub
 
     <Fact>
-    Public Sub UnTipoDeMovimientoPasaAlPanelDeStock()
+    Public Sub UnTipoDeMovimientoQuitaElPanelDeStock()
         Dim pantalla As frmMovimientos = Abrir()
+        pantalla.cmdStock.PerformClick()
         pantalla.cmdEntradas.PerformClick()
-        Assert.False(pantalla.gridStock.Visible)
-        Assert.True(pantalla.frStockActual.Visible)
-        Assert.False(pantalla.Button4.Visible)
+        Assert.False(pantalla.frStockActual.Visible)
+        Assert.True(pantalla.Button4.Visible)
     End Sub
 
     <Fact>
@@ -76,6 +76,17 @@ Public Class MovimientosTests
     End Sub
 
     <Fact>
+    Public Sub ElInformeDelStockActualLlevaUnaFilaPorProducto()
+        Dim pantalla As frmMovimientos = Abrir()
+        pantalla.cmdStock.PerformClick()
+        pantalla.Button4.PerformClick()
+        Dim visor As Listados.frmGrafico_Nube = Abiertas(Of Listados.frmGrafico_Nube).Single()
+        Assert.Equal(App.ConstantesComunes.rptStockActual, visor.ReportViewer1.LocalReport.ReportEmbeddedResource)
+        Assert.Equal({"103 Manguera 15m 8 40 14.5 Jardín", "102 Martillo 3.75 45 6.9 Ferretería", "101 Tornillos 4mm 0.5 20 1.2 Ferretería"},
+                     visor.tabla.Select(Function(d) String.Join(" ", d.Texto4, d.Texto1, d.Numerico2, d.Numerico3, d.Numerico4, d.Texto5)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub LimpiarVuelveAlEstadoInicial()
         Dim pantalla As frmMovimientos = Abrir()
         pantalla.cmdStock.PerformClick()
@@ -85,6 +96,8 @@ Public Class MovimientosTests
         Assert.Equal(pantalla.dtpDesde.Value, pantalla.dtpHasta.Value)
         Assert.Equal("", pantalla.lblNomProducto.Text)
         Assert.True(pantalla.gridStock.Visible)
+        Assert.False(pantalla.frStockActual.Visible)
+        Assert.True(pantalla.Button4.Visible)
     End Sub
 
     ''' <summary>
