@@ -167,8 +167,10 @@ Partial Public Class frmPrincipal
                 Case "DevolucionesVentas"
                     cmdDevVentas.PerformClick()
                 Case "Inventario"
+                    cmdEntrada.PerformClick()
                     Button9.PerformClick()
                 Case "MovimientoStock"
+                    cmdEntrada.PerformClick()
                     Button10.PerformClick()
                 Case "Historico"
                     cmdHistoricoOT.PerformClick()

@@ -156,8 +156,10 @@ Public Class frmPrincipalSolver
                 Case "cmdDevVentas"
                     cmdDevVentas.PerformClick()
                 Case "Button9"
+                    cmdEntrada.PerformClick()
                     Me.Button9.PerformClick()
                 Case "Button10"
+                    cmdEntrada.PerformClick()
                     Me.Button10.PerformClick()
                 Case "cmdHistoricoOT"
                     cmdHistoricoOT.PerformClick()

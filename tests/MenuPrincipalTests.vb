@@ -90,13 +90,15 @@ Public Class MenuPrincipalTests
     End Sub
 
     <Theory>
-    <InlineData("Menu\Stock\Movimientos\Consultas\Movimientos de stock\Detalle", 1)>
-    <InlineData("C:\Programas\Movimientos", 0)>
-    <InlineData(Nothing, 0)>
-    Public Sub LaRutaDeMenuAlAbrirPulsaElBotonDeSuTercerTramo(ByVal ruta As String, ByVal esperadas As Integer)
+    <InlineData("Menu\Stock\Movimientos\Consultas\Movimientos de stock\Detalle", "frmMovimientos", 1)>
+    <InlineData("C:\Programas\Movimientos", "frmMovimientos", 0)>
+    <InlineData(Nothing, "frmMovimientos", 0)>
+    <InlineData("Menu\Stock\Inventario\Consultas\Inventario de existencias", "frmModCaducado", 1)>
+    <InlineData("Menu\Stock\MovimientoStock\Consultas\Entradas de material", "frmModCaducado", 1)>
+    Public Sub LaRutaDeMenuAlAbrirPulsaElBotonDeSuTercerTramo(ByVal ruta As String, ByVal ventana As String, ByVal esperadas As Integer)
         NuevaBase("UPDATE EMPRESA SET RUTAMENU = " & If(ruta Is Nothing, "NULL", "'" & ruta & "'"))
         AbrirMenu()
-        Assert.Equal(esperadas, Abiertas(Of frmMovimientos).Count)
+        Assert.Equal(esperadas, Application.OpenForms.Cast(Of Form).Count(Function(f) f.GetType().Name = ventana))
     End Sub
 
     <Fact>

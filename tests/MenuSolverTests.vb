@@ -105,11 +105,20 @@ Public Class MenuSolverTests
         Assert.Equal(If(acepta, "Abono de la venta 7 del cliente 3", Nothing), abono)
     End Sub
 
-    <Fact>
-    Public Sub ElAccesoDirectoAlAbrirPulsaSuBotonYSeBorra()
-        NuevaBase("INSERT INTO ACCESOS_DIRECTOS VALUES (1, 1, 'Stock/Menu/cmdPedidos')")
+    <Theory>
+    <InlineData("Stock/Menu/cmdPedidos", "frmPedidos")>
+    <InlineData("a/b/Button9", "frmStockBase 3")>
+    <InlineData("a/b/Button10", "frmEntradaPedido")>
+    Public Sub ElAccesoDirectoAlAbrirPulsaSuBotonYSeBorra(ByVal opcion As String, ByVal ventana As String)
+        NuevaBase("INSERT INTO ACCESOS_DIRECTOS VALUES (1, 1, '" & opcion & "')")
+        Dim abiertas As New List(Of String)
+        Cuando(Function(f) TypeOf f Is frmStockBase, Sub(f)
+                                                        abiertas.Add("frmStockBase " & Modo(f))
+                                                        f.Close()
+                                                    End Sub)
         AbrirMenu()
-        Assert.Single(Abiertas(Of Pedidos.frmPedidos))
+        abiertas.AddRange(Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name))
+        Assert.Contains(ventana, abiertas)
         Assert.Equal(0L, Consulta("SELECT COUNT(*) FROM ACCESOS_DIRECTOS"))
     End Sub
 
