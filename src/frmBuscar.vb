@@ -264,7 +264,7 @@ Public Class frmBuscar
         End Select
     End Sub
 
-    Private Sub txtCodigo_LostFocus(sender As Object, e As EventArgs) Handles txtCodigo.LostFocus
+    Private Sub txtCodigo_LostFocus(sender As Object, e As EventArgs) Handles txtCodigo.LostFocus, txtnombre.LostFocus
         sender.BackColor = Color.White
     End Sub
 End Class

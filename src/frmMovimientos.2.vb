@@ -26,7 +26,7 @@ Partial Public Class frmMovimientos
                 .Cells(StringTable.GetString(8653)).Value = dtReader(StringTable.GetString(8653))
                 .Cells(StringTable.GetString(8670)).Value = dtReader(StringTable.GetString(8670))
                 ' A null id is replaced by a literal before CLng, because CLng throws on DBNull;
-                ' the same guard repeats in the next two lookups.
+                ' the same guard repeats in the lookups below.
                 .Cells(StringTable.GetString(2177)).Value = GetMovementAmount(CLng(IIf(IsDBNull(dtReader(StringTable.GetString(3498))), NumericLiterals.GetInt32(5772), dtReader(StringTable.GetString(3498)))))
                 .Cells(StringTable.GetString(8727)).Value = dtReader(StringTable.GetString(8727))
                 .Cells(StringTable.GetString(8793)).Value = dtReader(StringTable.GetString(8793))
@@ -39,7 +39,7 @@ Partial Public Class frmMovimientos
                     Case 0
                         If IsDBNull(dtReader(StringTable.GetString(8852))) = False Then
                             .Cells(StringTable.GetString(8793)).Value = StringTable.GetString(10846) & dtReader(StringTable.GetString(8852))
-                            .Cells(StringTable.GetString(8985)).Value = GetMovementCode(CLng(dtReader(StringTable.GetString(8852))), CLng(dtReader(StringTable.GetString(3498))))
+                            .Cells(StringTable.GetString(8985)).Value = GetMovementCode(CLng(dtReader(StringTable.GetString(8852))), CLng(IIf(IsDBNull(dtReader(StringTable.GetString(3498))), NumericLiterals.GetInt32(5772), dtReader(StringTable.GetString(3498)))))
                         Else
                             .Cells(StringTable.GetString(8793)).Value = StringTable.GetString(10865)
                         End If
@@ -134,6 +134,7 @@ Partial Public Class frmMovimientos
             lblNomProducto.Visible = True
             cmdBuscar.Visible = True
         End If
+        frmBuscarProducto.Dispose()
     End Sub
 
     ''' <summary>

@@ -146,8 +146,8 @@ Partial Public Class frmMovimientos
     End Sub
 
     Private Sub OnStockGridCellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridStock.CellClick
-        ' RowIndex -1 is the header row. Column 0 is never used as a filter key.
-        If e.RowIndex > -1 And e.ColumnIndex > 0 Then
+        ' RowIndex -1 is the header row. Column 0 and null cells are never used as a filter key.
+        If e.RowIndex > -1 And e.ColumnIndex > 0 AndAlso Not IsDBNull(gridStock.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
             FilterRowsByColumn(gridStock.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, gridStock.Columns(e.ColumnIndex).Name, gridStock)
         End If
     End Sub
@@ -226,6 +226,8 @@ Partial Public Class frmMovimientos
         Dim Listado As New List(Of DatosListados)
 
         For Each row As DataGridViewRow In gridStock.Rows
+            ' Rows hidden by a cell filter stay out of the report.
+            If Not row.Visible Then Continue For
             Dim Ejemplo As New DatosListados
 
             Ejemplo.Numerico3 = row.Cells("Cantidad").Value
@@ -237,8 +239,8 @@ Partial Public Class frmMovimientos
             Ejemplo.Texto2 = row.Cells("Cliente").Value
             ' A DBNull supplier delivery note becomes an empty string.
             Ejemplo.Texto3 = IIf(IsDBNull(row.Cells("Albarán Prov").Value), "", row.Cells("Albarán Prov").Value)
-            ' Observations get a "- " prefix only when they are not empty.
-            Ejemplo.Texto4 = IIf(row.Cells("observacion").Value = "", "", "- " & row.Cells("observacion").Value)
+            ' Observations get a "- " prefix only when they are neither null nor empty.
+            Ejemplo.Texto4 = IIf(IsDBNull(row.Cells("observacion").Value) OrElse row.Cells("observacion").Value = "", "", "- " & row.Cells("observacion").Value)
             Ejemplo.Texto35 = PendingText
             Ejemplo.Texto34 = DraftText
             Ejemplo.Texto33 = TitleText

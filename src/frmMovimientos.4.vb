@@ -77,6 +77,7 @@ Partial Public Class frmMovimientos
             ' A null id falls back to the literal, as with no row.
             GetMovementId = IIf(IsDBNull(dr(App.StringTable.GetString(12894))), App.NumericLiterals.GetInteger(6212), dr(App.StringTable.GetString(12894)))
         End If
+        dr.Close()
     End Function
 
     Private Function GetMovementCode(ByVal id_Linea As Long, ByVal Pieza As Long) As String
@@ -88,6 +89,7 @@ Partial Public Class frmMovimientos
         If dr.Read = True Then
             GetMovementCode = IIf(IsDBNull(dr(App.StringTable.GetString(8985))), "", dr(App.StringTable.GetString(8985)))
         End If
+        dr.Close()
     End Function
 
 End Class

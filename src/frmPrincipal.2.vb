@@ -16,6 +16,7 @@ Partial Public Class frmPrincipal
             If CheckPermission(sender.Name) Then
                 Dim Base As New frmStockBase(EstadosHistorico.Inventario, cmdInventarioFacturacion.Text)
                 Base.ShowDialog()
+                Base.Dispose()
             End If
         End If
     End Sub
@@ -60,6 +61,7 @@ Partial Public Class frmPrincipal
             If CheckPermission("Entrada") Then
                 Dim EntradaFacturacion As New frmStockBase(EstadosHistorico.Entrada, cmdEntradaFacturacion.Text)
                 Dim result As DialogResult = EntradaFacturacion.ShowDialog()
+                EntradaFacturacion.Dispose()
             End If
         End If
     End Sub

@@ -62,6 +62,7 @@ Partial Public Class frmPrincipal
 
             Dim frm As New frmStockBase(eStockBase.eDevProveedor, cmdDevolucionAProveedor.Text)
             Dim resultado As DialogResult = frm.ShowDialog
+            frm.Dispose()
 
         End If
 

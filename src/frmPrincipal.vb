@@ -111,6 +111,7 @@ Partial Public Class frmPrincipal
             ' Both handled buttons open mode 1 with Button1's caption, whichever one was clicked.
             Dim frmStock As New frmStockBase(CInt(1), Me.Button1.Text)
             Dim res As DialogResult = frmStock.ShowDialog
+            frmStock.Dispose()
         End If
     End Sub
 End Class

@@ -264,6 +264,7 @@ Public Class frmPrincipalSolver
         If verificarPermisosFormularios(sender.Name) Then
             Dim dev As New frmStockBase(1, cmdRegularizacion.Text)
             Dim rs = dev.ShowDialog()
+            dev.Dispose()
         End If
     End Sub
 
@@ -271,6 +272,7 @@ Public Class frmPrincipalSolver
         If verificarPermisosFormularios(sender.Name) Then
             Dim dev As New frmStockBase(2, cmdInventario.Text)
             Dim rs = dev.ShowDialog()
+            dev.Dispose()
         End If
     End Sub
 
@@ -285,6 +287,7 @@ Public Class frmPrincipalSolver
         If verificarPermisosFormularios("cmdEntrada") Then
             Dim dev As New frmStockBase(3, Button9.Text)
             Dim rs = dev.ShowDialog()
+            dev.Dispose()
         End If
     End Sub
 
@@ -332,6 +335,7 @@ Public Class frmPrincipalSolver
         If verificarPermisosFormularios("cmdDevolucionAProveedor") Then
             Dim dev As New frmStockBase(8, cmdDevolucionAProveedor.Text)
             Dim rs = dev.ShowDialog()
+            dev.Dispose()
         End If
     End Sub
     Private Sub cmdExportarProductos_Click(sender As Object, e As EventArgs) Handles Button11.Click

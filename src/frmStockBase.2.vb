@@ -156,9 +156,9 @@ Partial Public Class frmStockBase
                 ' Matches the supplier code on either table because of the LEFT JOIN.
                 consulta += " WHERE (stock.codprov = '" & Replace(CStr(cadena), "'", "''") & "'" & " OR proveedores.codprov = '" & Replace(CStr(cadena), "'", "''") & "'" & ")"
             Case "codsec"
-                ' CLng throws on non-numeric input. Values of 1 or less load every section
-                ' unfiltered.
-                If CLng(cadena) > 1 Then
+                ' Non-numeric input, an empty box included, and values of 1 or less load every
+                ' section unfiltered.
+                If IsNumeric(cadena) AndAlso CLng(cadena) > 1 Then
                     consulta += " WHERE codseccion = " & cadena
                 End If
         End Select

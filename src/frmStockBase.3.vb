@@ -217,6 +217,7 @@ Partial Public Class frmStockBase
                     SaveRecord()
 
                 End If
+                txt.Dispose()
                 Me.Refresh()
 
                 ' Reset and grid reload happen whether the dialog was confirmed or not.

@@ -56,14 +56,16 @@ Public Class MovimientosTests
     Public Sub PulsarUnaCeldaFiltraLasFilasYDeshacerLasMuestra()
         Dim pantalla As frmMovimientos = Abrir()
         pantalla.cmdLimpiar.PerformClick()
-        For Each tipo As String In {"Entrada", "Venta", "Entrada"}
+        For Each tipo As Object In New Object() {"Entrada", "Venta", "Entrada", DBNull.Value}
             pantalla.gridStock.Rows.Add(1, Date.Today, "Martillo", 2, 3.75, 10, tipo)
         Next
+        Lanzar(pantalla.gridStock, "OnCellClick", New DataGridViewCellEventArgs(pantalla.gridStock.Columns("Tipo").Index, 3))
+        Assert.Equal(4, pantalla.gridStock.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible))
         Lanzar(pantalla.gridStock, "OnCellClick", New DataGridViewCellEventArgs(pantalla.gridStock.Columns("Tipo").Index, 1))
-        Assert.Equal({False, True, False}, pantalla.gridStock.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Visible).ToArray())
+        Assert.Equal({False, True, False, False}, pantalla.gridStock.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Visible).ToArray())
         Assert.True(pantalla.cmdDeshacerFiltro.Visible)
         pantalla.cmdDeshacerFiltro.PerformClick()
-        Assert.Equal(3, pantalla.gridStock.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible))
+        Assert.Equal(4, pantalla.gridStock.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible))
     End Sub
 
     <Fact>

@@ -65,6 +65,8 @@ Public Class PantallaStockTests
         Assert.Equal("101,102", Nombres(pantalla))
         Lanzar(pantalla.txtCodigo, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal("", pantalla.txtCodigo.Text)
+        Lanzar(pantalla.txtCodigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("101,102,103", Nombres(pantalla))
         pantalla.txtnombre.Focus()
         Lanzar(pantalla, "OnKeyDown", New KeyEventArgs(Keys.F3))
         Assert.True(pantalla.txtCodigo.Focused)
