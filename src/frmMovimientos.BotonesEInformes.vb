@@ -13,7 +13,7 @@ Partial Public Class frmMovimientos
     ''' </summary>
     Public Shared ReadOnly Property Instance As frmMovimientos
         Get
-            If _defaultInstance Is MovementsFormHolder.MovementsForm Then
+            If _defaultInstance Is Nothing Then
                 _defaultInstance = New frmMovimientos
             Else
                 _defaultInstance.Activate()
@@ -66,7 +66,7 @@ Partial Public Class frmMovimientos
 
     End Sub
     Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        _defaultInstance = MovementsFormHolder.MovementsForm
+        _defaultInstance = Nothing
     End Sub
 
     Private Sub ApplyButtonColors(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -31,7 +31,7 @@ Partial Public Class frmMovimientos
             If ini.Length > App.NumericLiterals.GetInteger(6144) Or des.Length > App.NumericLiterals.GetInteger(6148) Or fin.Length > App.NumericLiterals.GetInteger(6152) Then
                 ' The slot each part fills is set by the index literals, not by the order of these
                 ' lines.
-                Dim partes As String() = App.StringArrayFactory.Allocate(App.NumericLiterals.GetInteger(6156))
+                Dim partes(App.NumericLiterals.GetInteger(6156) - 1) As String
                 partes(App.NumericLiterals.GetInteger(6160)) = fin
                 partes(App.NumericLiterals.GetInteger(6164)) = App.StringTable.GetString(12695)
                 partes(App.NumericLiterals.GetInteger(6168)) = ini

@@ -57,7 +57,7 @@ Partial Public Class frmStockBase
     ''' </summary>
     Public Shared ReadOnly Property Instance(ByVal Tipo As Integer, titulo As String) As frmStockBase
         Get
-            If _instance Is App.StockBaseFormHolder.StockBaseForm Then
+            If _instance Is Nothing Then
                 _instance = New frmStockBase(Tipo, titulo)
             Else
                 ' The existing window is brought to the front, and the arguments of this call are

@@ -34,18 +34,4 @@ Namespace Global.App
         End Function
     End Class
 
-    Public NotInheritable Class StringArrayFactory
-        Public Shared Function Allocate(ByVal tamaño As Integer) As String()
-            Return New String(tamaño - 1) {}
-        End Function
-    End Class
-
-    Public NotInheritable Class StockBaseFormHolder
-        Public Shared ReadOnly StockBaseForm As Global.Stock.frmStockBase
-    End Class
-
-    Public NotInheritable Class MovementsFormHolder
-        Public Shared ReadOnly MovementsForm As Global.Stock.frmMovimientos
-    End Class
-
 End Namespace
