@@ -26,7 +26,7 @@ Partial Public Class frmStockBase
     Private Sub SearchByCodigoClick(sender As Object, e As EventArgs) Handles cmdBuscarCodigo.Click
         LoadStockGrid(tipo_buscar.cod, txtCodigo.Text)
     End Sub
-    Private Sub OnCodigoKeyPress(sender As Object, e As KeyEventArgs) Handles txtCodigo.KeyDown
+    Private Sub OnCodigoKeyDown(sender As Object, e As KeyEventArgs) Handles txtCodigo.KeyDown
 
         Select Case e.KeyCode
             Case Keys.Enter
@@ -125,17 +125,17 @@ Partial Public Class frmStockBase
             frDatos.Visible = True
             frBotones.Visible = True
 
-            ' _maxRows holds the selected product code here. LoadProveedores builds its query from
-            ' it, so it must be set before that call.
-            _maxRows = row.Cells(campos_tablas.Cod_pro).Value
+            ' LoadProveedores builds its query from the selected product code, so it must be set
+            ' before that call.
+            _codigoProducto = row.Cells(campos_tablas.Cod_pro).Value
             LoadProveedores()
             text_Unidades.Focus()
-            _lookupKey = consultas_tablas.tipo_update
+            _operacion = consultas_tablas.tipo_update
         End If
     End Sub
 #End Region
     Private Function BuildUbicacionText(ByVal codigoProducto As Long) As String
-        Dim vacio As String = ""
+        Dim ubicacion As String = ""
         Dim instruccion As String = consultas_tablas.busca_ubicacion & codigoProducto
         ' The store filter is only added when a client filter is also present. With idCliente at
         ' zero or below, neither filter is added.
@@ -156,14 +156,14 @@ Partial Public Class frmStockBase
             Dim primera_letra As String = IIf(IsDBNull(rd(campos_ubi.Primera_letra)), "", rd(campos_ubi.Primera_letra))
             Dim numero As String = IIf(IsDBNull(rd(campos_ubi.Pos_num)), "", rd(campos_ubi.Pos_num))
             If segunda_letra.Length > 0 Or primera_letra.Length > 0 Or numero.Length > 0 Then
-                vacio = numero & guion_separacion & segunda_letra & guion_separacion & primera_letra
+                ubicacion = numero & guion_separacion & segunda_letra & guion_separacion & primera_letra
             End If
         End If
         rd.Close()
-        Return vacio
+        Return ubicacion
     End Function
     Private Sub LoadProveedores()
-        Dim instruccion As String = Select_From & campos_tablas.Cod_prov & condicionProveedorProducto & _maxRows
+        Dim instruccion As String = Select_From & campos_tablas.Cod_prov & condicionProveedorProducto & _codigoProducto
         Dim DT As DataTable = AppGlobals.Database.ConsultaBD_DataTable(instruccion)
         cbProveedor.DataSource = DT
         cbProveedor.DisplayMember = campos_prov.Razon_social 'columna que se muestra
@@ -192,7 +192,7 @@ Partial Public Class frmStockBase
     Private Sub ResetFormState(sender As Object, e As EventArgs) Handles cmdCancelar.Click
         frDatos.Visible = False
         frBotones.Visible = False
-        _maxRows = 0
+        _codigoProducto = 0
     End Sub
     Private Sub GuardarProducto(sender As Object, e As EventArgs) Handles cmdAceptar.Click
         Dim numero As Double = 0
@@ -208,16 +208,16 @@ Partial Public Class frmStockBase
                 ' The dialog position is converted to screen coordinates by adding the offsets of
                 ' each nested container, then placed 70 pixels inside Panel4.
                 Dim p As New Point(Me.Left + Panel4.Left + 70, Me.Top + Me.fr_cabecera.Top + frHijo.Top + Panel4.Top + 70)
-                Dim txt As New frmAviso(_calcMode, MSG_PEDIDO_CONFIRMAR & lblTitulo.Text & SIGNO_CERRAR_PARENTESIS, txtNomProd.Text, numero, p, Panel4.Size)
+                Dim aviso As New frmAviso(_tipo, MSG_PEDIDO_CONFIRMAR & lblTitulo.Text & SIGNO_CERRAR_PARENTESIS, txtNomProd.Text, numero, p, Panel4.Size)
 
                 Me.Refresh()
                 ' Only OK saves the entry.
-                If txt.ShowDialog = vbOK Then
+                If aviso.ShowDialog = vbOK Then
 
                     SaveRecord()
 
                 End If
-                txt.Dispose()
+                aviso.Dispose()
                 Me.Refresh()
 
                 ' Reset and grid reload happen whether the dialog was confirmed or not.
@@ -244,7 +244,7 @@ Partial Public Class frmStockBase
 
         ' The stock limit applies only in tipo_leido mode. Units may not exceed current stock, so
         ' with stock 5, entering 7 is refused.
-        If _calcMode = consultas_tablas.tipo_leido Then
+        If _tipo = consultas_tablas.tipo_leido Then
             If cuanto > txtStocActual.Text Then
                 esCorrecto = False
                 Dim resp As MsgBoxResult

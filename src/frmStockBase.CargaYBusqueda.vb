@@ -17,7 +17,7 @@ Partial Public Class frmStockBase
         LoadProveedorPanel()
 
         ' Only the first row of empresas is read. A null code gives 0, and an empty table leaves
-        ' _pageSize unchanged.
+        ' _codigoEmpresa unchanged.
         CargarDatosIniciales()
 
         'ajustamos posición de los controles ayuda 18/04/2018
@@ -50,11 +50,11 @@ Partial Public Class frmStockBase
 
     End Sub
 
-    Private Sub OpenHelpLink(sender As Object,
+    Private Sub OpenYoutube(sender As Object,
                                e As EventArgs) Handles cmdYoutube.Click
 
-        ' Any other _calcMode value makes the button do nothing.
-        Select Case _calcMode
+        ' Any other _tipo value makes the button do nothing.
+        Select Case _tipo
             Case 3
                 Dim u As System.Diagnostics.Process = System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=doLHURj66K0")
             Case 4
@@ -97,7 +97,7 @@ Partial Public Class frmStockBase
         'Nos dara el codigo de la empresa 
         Dim dtr As DataTableReader = App.AppGlobals.Database.ConsultaBD_DataTableReader("SELECT empresas.codempresa FROM empresas")
         If dtr.Read Then
-            _pageSize = CInt(IIf(IsDBNull(dtr("codempresa")), 0, dtr("codempresa")))
+            _codigoEmpresa = CInt(IIf(IsDBNull(dtr("codempresa")), 0, dtr("codempresa")))
         End If
 
     End Sub
@@ -105,7 +105,7 @@ Partial Public Class frmStockBase
         Me.Close()
     End Sub
 
-    Private Sub OpenTitleTool(sender As Object,
+    Private Sub OpenManual(sender As Object,
                                e As EventArgs) Handles cmdAyuda.Click
 
 
@@ -128,7 +128,7 @@ Partial Public Class frmStockBase
         txtnombre.Text = ""
     End Sub
 
-    Private Sub HandleKeyPress(sender As Object, e As KeyEventArgs) Handles txtnombre.KeyDown
+    Private Sub OnNombreKeyDown(sender As Object, e As KeyEventArgs) Handles txtnombre.KeyDown
         'F4
         If e.KeyCode = Keys.F4 Then
             SearchByName(sender, New System.EventArgs)

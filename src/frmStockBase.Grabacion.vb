@@ -11,8 +11,8 @@ Partial Public Class frmStockBase
 
         txtnombre.Text = ""
         txtCodigo.Text = ""
-        _maxRows = cla_Pedidos.PasoEntero
-        _lookupKey = cla_Pedidos.PasoCadena
+        _codigoProducto = cla_Pedidos.PasoEntero
+        _operacion = cla_Pedidos.PasoCadena
         _stockRecordId = cla_Pedidos.PasoEntero
 
 
@@ -26,15 +26,15 @@ Partial Public Class frmStockBase
         Dim regGrabados As Integer
 
         lbOculto = _isEditing
-        If _isEditing And _filterText = cla_Pedidos.cteProveedorGenerico Then lbOculto = True
+        If _isEditing And _codigoProveedor = cla_Pedidos.cteProveedorGenerico Then lbOculto = True
 
         LetrasOp = ""
         LetrasC_Crp = ""
 
-        LetrasOp = LetrasOp & "" & _maxRows & Comas
+        LetrasOp = LetrasOp & "" & _codigoProducto & Comas
         LetrasOp = LetrasOp & "" & txtNomProd.Text & Comas
 
-        LetrasOp = LetrasOp & "" & _calcMode & Comas
+        LetrasOp = LetrasOp & "" & _tipo & Comas
         LetrasOp = LetrasOp & "" & CDbl(text_Unidades.Text) & Comas
         LetrasOp = LetrasOp & "" & txtCoste.Text & Comas
 
@@ -43,15 +43,15 @@ Partial Public Class frmStockBase
 
         LetrasOp = LetrasOp & "" & txtObservaciones.Text & Comas
 
-        Select Case _calcMode
+        Select Case _tipo
 
             Case 0
-                LetrasC_Crp = LetrasC_Crp & "" & (GetQuantityById(_maxRows) + CDbl(text_Unidades.Text)) & Comas
-                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_maxRows) + CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetQuantityById(_codigoProducto) + CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_codigoProducto) + CDbl(text_Unidades.Text)) & Comas
 
             Case 2
-                LetrasC_Crp = LetrasC_Crp & "" & (GetPriceById(_maxRows) + CDbl(text_Unidades.Text)) & Comas
-                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_maxRows) - CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetPriceById(_codigoProducto) + CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_codigoProducto) - CDbl(text_Unidades.Text)) & Comas
 
             Case 3
                 LetrasC_Crp = LetrasC_Crp & "" & CDbl(text_Unidades.Text) & Comas
@@ -59,8 +59,8 @@ Partial Public Class frmStockBase
                 LetrasC_Crp = LetrasC_Crp & ""
 
             Case 4
-                LetrasC_Crp = LetrasC_Crp & "" & (GetPriceById(_maxRows) + CDbl(text_Unidades.Text)) & Comas
-                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_maxRows) - CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetPriceById(_codigoProducto) + CDbl(text_Unidades.Text)) & Comas
+                LetrasC_Crp = LetrasC_Crp & "" & (GetCostById(_codigoProducto) - CDbl(text_Unidades.Text)) & Comas
 
         End Select
 
@@ -68,7 +68,7 @@ Partial Public Class frmStockBase
         LetrasC_Crp = LetrasC_Crp & "" & txtCoste.Text & Comas
         LetrasC_Crp = LetrasC_Crp & "" & txtPrecio.Text & Comas
 
-        regGrabados = Database.Update_BD_Local(cla_Pedidos.cteTablaCabecera, LetrasC_Crp, "codigo_barras=" & _maxRows)
+        regGrabados = Database.Update_BD_Local(cla_Pedidos.cteTablaCabecera, LetrasC_Crp, "codigo_barras=" & _codigoProducto)
 
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class frmStockBase
 
     End Sub
 
-    Private Sub ResetEmptyInput(sender As Object, e As EventArgs)
+    Private Sub ClearPositiveInput(sender As Object, e As EventArgs)
 
         If sender.Text.Length > 0 Then
             If CDbl(sender.Text) > 0 Then

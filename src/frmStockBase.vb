@@ -32,18 +32,18 @@ Partial Public Class frmStockBase
     Private _stockFactor As Double
 
     Private _costFactor As Double
-    Private _calcMode As Integer
+    Private _tipo As Integer
 
 
-    Dim _maxRows As Long = App.NumericLiterals.GetValue(14164)
-    Dim _lookupKey As String = App.StringTable.GetString(3511)
+    Dim _codigoProducto As Long = App.NumericLiterals.GetValue(14164)
+    Dim _operacion As String = App.StringTable.GetString(3511)
     Dim _stockRecordId As Long = App.NumericLiterals.GetValue(14168)
     ''' <summary>
     ''' A nonzero stored number starts the form in editing mode.
     ''' </summary>
     Dim _isEditing As Boolean = App.NumericLiterals.GetValue(14172) <> 0
-    Dim _filterText As String = ""
-    Dim _pageSize As Integer = App.NumericLiterals.GetValue(14176)
+    Dim _codigoProveedor As String = ""
+    Dim _codigoEmpresa As Integer = App.NumericLiterals.GetValue(14176)
     Dim _searchText As String = ""
 
 
@@ -75,11 +75,11 @@ Partial Public Class frmStockBase
 
         ' This call is required by the designer.
         InitializeComponent()
-        ' lanzarPrincipal runs before _calcMode is assigned, so during that call _calcMode still
+        ' lanzarPrincipal runs before _tipo is assigned, so during that call _tipo still
         ' holds its default of 0.
         lanzarPrincipal()
         ' Add any initialization after the InitializeComponent() call.
-        _calcMode = Tipo
+        _tipo = Tipo
 
         ' Tipo is taken relative to a stored base value, so the cases are offsets from that base.
         ' Any other offset, including 1, keeps the designer layout unchanged.

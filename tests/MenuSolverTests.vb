@@ -10,7 +10,7 @@ Public Class MenuSolverTests
     End Function
 
     Private Shared Function Modo(ByVal pantalla As frmStockBase) As Integer
-        Return GetType(frmStockBase).GetField("_calcMode", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+        Return GetType(frmStockBase).GetField("_tipo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
     End Function
 
     <Fact>
