@@ -65,7 +65,7 @@ Partial Public Class frmMovimientos
         txtTotal.Text = FormatNumber(totalStock, Me.numDecimales)
 
     End Sub
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ClearDefaultInstance(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         _defaultInstance = Nothing
     End Sub
 

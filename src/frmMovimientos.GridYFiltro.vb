@@ -110,7 +110,7 @@ Partial Public Class frmMovimientos
     ''' <summary>
     ''' Returns False as soon as a button with this name is found and True when none matches.
     ''' </summary>
-    Private Function HasButtonNamed(buttonName As String) As Boolean
+    Private Function IsButtonNameFree(buttonName As String) As Boolean
         Dim bolRetorno = True
         Dim i = 0
         While bolRetorno = True And i < _dynamicButtons.Count
@@ -154,12 +154,12 @@ Partial Public Class frmMovimientos
     ''' <summary>
     ''' Shows both controls whenever the pointer moves over the label.
     ''' </summary>
-    Private Sub HideSearchControls(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblNomProducto.MouseMove
+    Private Sub ShowSearchControls(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblNomProducto.MouseMove
         lblNomProducto.Visible = True
         cmdBuscar.Visible = True
     End Sub
 
-    Private Sub ShowSearchControls(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBuscar.MouseLeave
+    Private Sub HideSearchControls(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBuscar.MouseLeave
         ' Both controls are hidden only while a product filter is set.
         If lblNomProducto.Tag <> NumericLiterals.GetInt32(5900) Then
             cmdBuscar.Visible = False

@@ -67,7 +67,7 @@ Partial Public Class frmMovimientos
         ' The child name is the parent's name plus a fixed suffix, so each parent maps to one
         ' child name for the existence check.
         infoBoton = botonPadre.Name & StringTable.GetString(9219)
-        If If(HasButtonNamed(infoBoton), 1, 0) = NumericLiterals.GetInt32(5588) Then
+        If If(IsButtonNameFree(infoBoton), 1, 0) = NumericLiterals.GetInt32(5588) Then
             Dim nuevoBoton = New Button
 
             With nuevoBoton
@@ -105,28 +105,28 @@ Partial Public Class frmMovimientos
                 colorBoton = botonPadre.BackColor
 
 
-                Dim tamTextoInfoBoton As Integer
+                Dim tipoMovimiento As Integer
 
-                ' Parent names not listed here leave tamTextoInfoBoton at 0, and 0 is then passed
+                ' Parent names not listed here leave tipoMovimiento at 0, and 0 is then passed
                 ' to FillStockGrid.
                 Select Case botonPadre.Name
                     Case StringTable.GetString(8468)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5656)
+                        tipoMovimiento = NumericLiterals.GetInt32(5656)
                     Case StringTable.GetString(8401)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5660)
+                        tipoMovimiento = NumericLiterals.GetInt32(5660)
                     Case StringTable.GetString(8310)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5664)
+                        tipoMovimiento = NumericLiterals.GetInt32(5664)
                     Case StringTable.GetString(8201)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5668)
+                        tipoMovimiento = NumericLiterals.GetInt32(5668)
                     Case StringTable.GetString(8098)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5672)
+                        tipoMovimiento = NumericLiterals.GetInt32(5672)
                     Case StringTable.GetString(7987)
-                        tamTextoInfoBoton = NumericLiterals.GetInt32(5676)
+                        tipoMovimiento = NumericLiterals.GetInt32(5676)
                 End Select
                 .BackColor = colorBoton
                 _dynamicButtons.Add(nuevoBoton)
 
-                FillStockGrid(botonPadre, colorBoton, tamTextoInfoBoton)
+                FillStockGrid(botonPadre, colorBoton, tipoMovimiento)
             End With
         End If
 
