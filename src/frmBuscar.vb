@@ -13,7 +13,7 @@ Public Class frmBuscar
     ''' Holds codmaestro from the first pa_maestro row by name, or 0 when there are no rows or the
     ''' value is NULL.
     ''' </summary>
-    Private n_coste As Integer = 0
+    Private n_grupo As Integer = 0
 
     Public Sub New()
 
@@ -51,7 +51,7 @@ Public Class frmBuscar
         ' KeyPreview lets the form see F2 before the focused control does.
         KeyPreview = True
         AddHandler Me.KeyDown, AddressOf frmBuscar_KeyDown
-        cargarProveedores()
+        cargarSectores()
 
         ' The grid stays empty until a sector button or a search fills it.
         CargarDatosIniciales()
@@ -60,7 +60,7 @@ Public Class frmBuscar
     Public Sub CargarDatosIniciales()
         Dim dt As DataTableReader = AppGlobals.Database.ConsultaBD_DataTableReader("Select m.codmaestro [GRUP], m.nombre from pa_maestro m order by m.nombre")
         If dt.Read Then
-            n_coste = IIf(IsDBNull(dt("GRUP")), 0, dt("GRUP"))
+            n_grupo = IIf(IsDBNull(dt("GRUP")), 0, dt("GRUP"))
         End If
     End Sub
 
@@ -76,7 +76,7 @@ Public Class frmBuscar
         End Select
     End Sub
 
-    Private Sub cargarProveedores()
+    Private Sub cargarSectores()
 
         Dim conta As Integer = 0
 

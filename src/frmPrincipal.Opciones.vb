@@ -25,7 +25,7 @@ Partial Public Class frmPrincipal
     ''' Only reveals the entry sub-panel at Panel6's position; the entry screens open from its own
     ''' buttons.
     ''' </summary>
-    Private Sub AlignEntryPanel(sender As Object, e As EventArgs) Handles cmdEntradaFacturacion.Click, cmdEntrada.Click
+    Private Sub ShowEntryPanel(sender As Object, e As EventArgs) Handles cmdEntradaFacturacion.Click, cmdEntrada.Click
         frEntrada.Location = Panel6.Location
         frEntrada.Visible = True
     End Sub
@@ -34,11 +34,11 @@ Partial Public Class frmPrincipal
     ''' object or no list, everything is allowed. The denial dialog is shown here, so callers only
     ''' need to stop.
     ''' </summary>
-    Private Function CheckPermission(ByVal Form As String) As Boolean
+    Private Function CheckPermission(ByVal nombreControl As String) As Boolean
         Dim retorna As Boolean = True
         If AppGlobals.Permissions IsNot Nothing Then
             If AppGlobals.Permissions.ListaRestricciones IsNot Nothing Then
-                Dim permiso As New PermisosEmpleado.Permisos("458", Me.Name, Form)
+                Dim permiso As New PermisosEmpleado.Permisos("458", Me.Name, nombreControl)
                 If (AppGlobals.Permissions.ListaRestricciones.Contains(permiso)) Then
                     Dim Aviso As New Avisos.frmPermisoDenegado
                     Aviso.ShowDialog()
@@ -159,10 +159,10 @@ Partial Public Class frmPrincipal
         End If
         ' Menu path used to open a screen directly on load; paths of 3 characters or fewer skip
         ' both the jump and the local database delete.
-        _cachedText = ObtenerRutaMenu()
+        _rutaMenu = ObtenerRutaMenu()
 
-        If _cachedText.Length > 3 Then
-            Dim RutaPrincipal As String = GetMenuSegment(_cachedText, 2)
+        If _rutaMenu.Length > 3 Then
+            Dim RutaPrincipal As String = GetMenuSegment(_rutaMenu, 2)
             ' PerformClick runs the same handler as a user click, so the licence and permission
             ' checks still apply to a jump.
             Select Case RutaPrincipal

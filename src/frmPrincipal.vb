@@ -10,7 +10,7 @@ Partial Public Class frmPrincipal
     ''' of opening the module.
     ''' </summary>
     Private _expiryStatus As Integer
-    Private _cachedText As String
+    Private _rutaMenu As String
     Private Shared _activeInstance As frmPrincipal
     Private _components As System.ComponentModel.IContainer
 
@@ -92,7 +92,7 @@ Partial Public Class frmPrincipal
     ''' <summary>
     ''' Clears the shared reference so it no longer points at a menu that is closing.
     ''' </summary>
-    Private Sub SaveActiveInstance(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ClearActiveInstance(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         _activeInstance = Nothing
     End Sub
 

@@ -191,13 +191,13 @@ Public Class frmPrincipalSolver
         End If
 
     End Sub
-    Private Function obtenerValorEnArray(arr As String, delimiter As Integer) As String
-        If (arr.Length > 0) Then
+    Private Function obtenerValorEnArray(ruta As String, posicion As Integer) As String
+        If (ruta.Length > 0) Then
 
-            Dim opcMenuSplit() As String = arr.Split("/"c)
+            Dim opcMenuSplit() As String = ruta.Split("/"c)
 
-            If opcMenuSplit.Length > delimiter Then
-                Return opcMenuSplit(delimiter)
+            If opcMenuSplit.Length > posicion Then
+                Return opcMenuSplit(posicion)
             Else
                 Return ""
             End If
@@ -221,16 +221,16 @@ Public Class frmPrincipalSolver
             End If
         End If
 
-        Dim dttDevPedidos As DataTableReader = AppGlobals.Database.ConsultaBD_DataTableReader(cadSQL)
+        Dim dtrAccesos As DataTableReader = AppGlobals.Database.ConsultaBD_DataTableReader(cadSQL)
 
-        If dttDevPedidos.Read() Then
-            If IsDBNull(dttDevPedidos("OPCION_MENU")) = False Then
+        If dtrAccesos.Read() Then
+            If IsDBNull(dtrAccesos("OPCION_MENU")) = False Then
 
-                resulto = dttDevPedidos("OPCION_MENU")
+                resulto = dtrAccesos("OPCION_MENU")
 
             End If
         End If
-        dttDevPedidos.Close()
+        dtrAccesos.Close()
         Return resulto
     End Function
     ''' <summary>
