@@ -133,8 +133,6 @@ Public Class frmBuscar
 
         End While
 
-        Dim mcale As New MonthCalendar
-
         panelProveedor.MostrarLista(lista)
 
     End Sub
@@ -142,8 +140,7 @@ Public Class frmBuscar
 
     Private Sub cualquier_panel_Click(ByVal sender As Object, ByVal e As Object)
 
-        Dim p As New ObjetoPanel
-        p = e
+        Dim p As ObjetoPanel = e
         Dim valor As String
 
         If p.Valor Is Nothing Then

@@ -147,7 +147,7 @@ Partial Public Class frmMovimientos
 
     Private Sub OnStockGridCellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridStock.CellClick
         ' RowIndex -1 is the header row. Column 0 and null cells are never used as a filter key.
-        If e.RowIndex > -1 And e.ColumnIndex > 0 AndAlso Not IsDBNull(gridStock.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
+        If e.RowIndex > FilaCabecera And e.ColumnIndex > 0 AndAlso Not IsDBNull(gridStock.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
             FilterRowsByColumn(gridStock.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, gridStock.Columns(e.ColumnIndex).Name, gridStock)
         End If
     End Sub

@@ -19,7 +19,7 @@ Partial Public Class frmMovimientos
         c_consulta &= StringTable.GetString(10759)
         Dim dtReader = AppGlobals.Database.ConsultaBD_DataTableReader(c_consulta)
         While dtReader.Read
-            Dim contador = gridStock.Rows.Add
+            gridStock.Rows.Add()
             Dim idx As Integer = gridStock.Rows.Count - NumericLiterals.GetInt32(5768)
             With gridStock.Rows(idx)
                 .Cells(StringTable.GetString(8628)).Value = dtReader(StringTable.GetString(8628))

@@ -101,8 +101,7 @@ Partial Public Class frmMovimientos
 
                 .FlatAppearance.BorderColor = Color.White
 
-                Dim colorBoton = Color.White
-                colorBoton = botonPadre.BackColor
+                Dim colorBoton = botonPadre.BackColor
 
 
                 Dim tipoMovimiento As Integer

@@ -58,10 +58,10 @@ Partial Public Class frmPrincipal
         End If
 
         ' Permission is looked up by the clicked button's Name.
-        If CheckPermission(CStr(sender.Name)) Then
+        If CheckPermission(sender.Name) Then
 
             Dim frm As New frmStockBase(eStockBase.eDevProveedor, cmdDevolucionAProveedor.Text)
-            Dim resultado As DialogResult = frm.ShowDialog
+            frm.ShowDialog()
             frm.Dispose()
 
         End If

@@ -60,7 +60,7 @@ Partial Public Class frmPrincipal
         Else
             If CheckPermission("Entrada") Then
                 Dim EntradaFacturacion As New frmStockBase(EstadosHistorico.Entrada, cmdEntradaFacturacion.Text)
-                Dim result As DialogResult = EntradaFacturacion.ShowDialog()
+                EntradaFacturacion.ShowDialog()
                 EntradaFacturacion.Dispose()
             End If
         End If
@@ -196,7 +196,7 @@ Partial Public Class frmPrincipal
 
             ' Modal screens opened by the jump have been closed before this runs; screens opened
             ' with Show are still open.
-            Dim x As Integer = AppGlobals.Database.Delete_BD_Local("Stock", "BD.sdf")
+            AppGlobals.Database.Delete_BD_Local("Stock", "BD.sdf")
         End If
     End Sub
 

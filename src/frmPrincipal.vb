@@ -55,7 +55,7 @@ Partial Public Class frmPrincipal
     Public Sub New()
         AppGlobals.Database = ConexionBD.ConexionBD.AbrirConexion()
         AppGlobals.Utilities = New Utilidades1(AppGlobals.Database.conexion, Language.obtenerLiteral(16817), Language.obtenerLiteral(16838), AppGlobals.AppTitle, Application.StartupPath)
-        AppGlobals.Permissions = New PermisosEmpleado.PermisosEmpleado(CStr(0717), Language.obtenerLiteral(16859))
+        AppGlobals.Permissions = New PermisosEmpleado.PermisosEmpleado("717", Language.obtenerLiteral(16859))
 
         InitializeComponent()
 
@@ -109,8 +109,8 @@ Partial Public Class frmPrincipal
         ' designer changes which permission is checked.
         If CheckPermission(sender.Name) = True Then
             ' Both handled buttons open mode 1 with Button1's caption, whichever one was clicked.
-            Dim frmStock As New frmStockBase(CInt(1), Me.Button1.Text)
-            Dim res As DialogResult = frmStock.ShowDialog
+            Dim frmStock As New frmStockBase(1, Me.Button1.Text)
+            frmStock.ShowDialog()
             frmStock.Dispose()
         End If
     End Sub

@@ -38,7 +38,7 @@ Public Class frmPrincipalSolver
         AppGlobals.Utilities = New Utilidades.Utilidades1(AppGlobals.Database.conexion, "NUM_DISCO", "NUM_PROCESADOR", "NUM_PLACA_BASE", Application.StartupPath)
         ' The standalone constructor opens its own connection and uses employee "0" for
         ' permissions.
-        AppGlobals.Permissions = New PermisosEmpleado.PermisosEmpleado(CStr(0), "EMPLEADO")
+        AppGlobals.Permissions = New PermisosEmpleado.PermisosEmpleado("0", "EMPLEADO")
 
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
@@ -247,7 +247,7 @@ Public Class frmPrincipalSolver
 
                 If AppGlobals.Permissions.ListaRestricciones.Contains(permiso) Then
                     Dim frmPermisoDenegado As New Avisos.frmPermisoDenegado(True)
-                    Dim rs = frmPermisoDenegado.ShowDialog()
+                    frmPermisoDenegado.ShowDialog()
                     permitido = False
                 End If
             End If
@@ -263,15 +263,15 @@ Public Class frmPrincipalSolver
     Private Sub cmdRegularizacion_Click(sender As Object, e As EventArgs) Handles cmdRegularizacion.Click
         If verificarPermisosFormularios(sender.Name) Then
             Dim dev As New frmStockBase(1, cmdRegularizacion.Text)
-            Dim rs = dev.ShowDialog()
+            dev.ShowDialog()
             dev.Dispose()
         End If
     End Sub
 
     Private Sub cmdInventario_Click(sender As Object, e As EventArgs) Handles cmdInventario.Click
         If verificarPermisosFormularios(sender.Name) Then
-            Dim dev As New frmStockBase(2, cmdInventario.Text)
-            Dim rs = dev.ShowDialog()
+            Dim dev As New frmStockBase(EstadosHistorico.Inventario, cmdInventario.Text)
+            dev.ShowDialog()
             dev.Dispose()
         End If
     End Sub
@@ -285,8 +285,8 @@ Public Class frmPrincipalSolver
         ' The receipt sub-options check against "cmdEntrada", so they share the restriction of the
         ' button that opens them.
         If verificarPermisosFormularios("cmdEntrada") Then
-            Dim dev As New frmStockBase(3, Button9.Text)
-            Dim rs = dev.ShowDialog()
+            Dim dev As New frmStockBase(EstadosHistorico.Entrada, Button9.Text)
+            dev.ShowDialog()
             dev.Dispose()
         End If
     End Sub
@@ -333,8 +333,8 @@ Public Class frmPrincipalSolver
 
     Private Sub cmdDevolucionAProveedor_Click(sender As Object, e As EventArgs) Handles cmdDevolucionAProveedor.Click
         If verificarPermisosFormularios("cmdDevolucionAProveedor") Then
-            Dim dev As New frmStockBase(8, cmdDevolucionAProveedor.Text)
-            Dim rs = dev.ShowDialog()
+            Dim dev As New frmStockBase(eStockBase.eDevProveedor, cmdDevolucionAProveedor.Text)
+            dev.ShowDialog()
             dev.Dispose()
         End If
     End Sub

@@ -65,7 +65,6 @@ Partial Public Class frmStockBase
         cuantos += 1
         Do While rd.Read
             objpanel_Prov = New ObjetoPanel
-            Dim p As New MonthCalendar
             objpanel_Prov.VisibleLabel = False
             color_boton = cuantos Mod 3
             objpanel_Prov.ColorBoton = AppGlobals.ColorForStatus(color_boton)
@@ -90,8 +89,7 @@ Partial Public Class frmStockBase
     End Sub
 
     Private Sub OnProveedorButtonClick(ByVal sender As Object, ByVal e As Object)
-        Dim obj As New ObjetoPanel
-        obj = CType(e, ObjetoPanel)
+        Dim obj As ObjetoPanel = CType(e, ObjetoPanel)
         Dim dato As String
         If obj.Valor Is Nothing Then
             dato = todos_cod_desc
@@ -247,8 +245,7 @@ Partial Public Class frmStockBase
         If _tipo = consultas_tablas.tipo_leido Then
             If cuanto > txtStocActual.Text Then
                 esCorrecto = False
-                Dim resp As MsgBoxResult
-                resp = MsgBox(MSG_NO_UNIDAD_AUN, MsgBoxStyle.OkOnly, MSG_AVISO)
+                MsgBox(MSG_NO_UNIDAD_AUN, MsgBoxStyle.OkOnly, MSG_AVISO)
             End If
 
         End If

@@ -56,11 +56,11 @@ Partial Public Class frmStockBase
         ' Any other _tipo value makes the button do nothing.
         Select Case _tipo
             Case 3
-                Dim u As System.Diagnostics.Process = System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=doLHURj66K0")
+                System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=doLHURj66K0")
             Case 4
                 System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=Zm1fiTSLu-A")
             Case 1
-                Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=dVxcwdRVSKc")
+                System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=dVxcwdRVSKc")
         End Select
 
 
@@ -113,7 +113,7 @@ Partial Public Class frmStockBase
         ' stockbase.pdf.
         If File.Exists(Application.StartupPath & "\Manuales\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf") Then
 
-            Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(Application.StartupPath & "\Manuales\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf")
+            System.Diagnostics.Process.Start(Application.StartupPath & "\Manuales\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf")
 
         Else
 

@@ -23,7 +23,6 @@ Partial Public Class frmStockBase
         Dim lbOculto As Boolean
         Dim LetrasOp As String
         Dim LetrasC_Crp As String
-        Dim regGrabados As Integer
 
         lbOculto = _isEditing
         If _isEditing And _codigoProveedor = cla_Pedidos.cteProveedorGenerico Then lbOculto = True
@@ -64,11 +63,11 @@ Partial Public Class frmStockBase
 
         End Select
 
-        regGrabados = Database.Insert_BD_Local(cla_Pedidos.cteTablaHistorico, LetrasOp, "")
+        Database.Insert_BD_Local(cla_Pedidos.cteTablaHistorico, LetrasOp, "")
         LetrasC_Crp = LetrasC_Crp & "" & txtCoste.Text & Comas
         LetrasC_Crp = LetrasC_Crp & "" & txtPrecio.Text & Comas
 
-        regGrabados = Database.Update_BD_Local(cla_Pedidos.cteTablaCabecera, LetrasC_Crp, "codigo_barras=" & _codigoProducto)
+        Database.Update_BD_Local(cla_Pedidos.cteTablaCabecera, LetrasC_Crp, "codigo_barras=" & _codigoProducto)
 
     End Sub
 
@@ -121,7 +120,7 @@ Partial Public Class frmStockBase
     Private Sub NumericKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCoste.KeyPress, txtPrecio.KeyPress
 
         Dim comprobar As New Comprobaciones.Comprobaciones
-        e.KeyChar = comprobar.textoNumerico(e.KeyChar, sender, 2)
+        e.KeyChar = comprobar.textoNumerico(e.KeyChar, sender, Comprobaciones.Comprobaciones.TiposNumeros.Decimales)
 
     End Sub
 
@@ -129,11 +128,10 @@ Partial Public Class frmStockBase
 
         Dim aviso As New frmAvisoInventario
         If aviso.ShowDialog() = DialogResult.OK Then
-            Dim registros As Long = 0
             If LCase(Database.conexion.ConnectionString).Contains("") Or LCase(Database.conexion.ConnectionString).Contains("") Or LCase(Database.conexion.ConnectionString).Contains("") Then
-                registros = Database.GrabacionBD("")
+                Database.GrabacionBD("")
             Else
-                registros = Database.GrabacionBD("")
+                Database.GrabacionBD("")
             End If
             ClearFields()
         End If
