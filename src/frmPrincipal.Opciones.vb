@@ -53,7 +53,7 @@ Partial Public Class frmPrincipal
         Listados.Show()
     End Sub
  
-    Private Sub OnEntryInvoicingClick(sender As Object, e As EventArgs) Handles Button9.Click
+    Private Sub OpenStockEntry(sender As Object, e As EventArgs) Handles Button9.Click
         If _expiryStatus = Comprobaciones.NoLicencia() Then
             Dim avi As New Avisos.frmModCaducado
             avi.Show()

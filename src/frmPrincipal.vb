@@ -12,7 +12,7 @@ Partial Public Class frmPrincipal
     Private _expiryStatus As Integer
     Private _rutaMenu As String
     Private Shared _activeInstance As frmPrincipal
-    Private _components As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
@@ -96,7 +96,7 @@ Partial Public Class frmPrincipal
         _activeInstance = Nothing
     End Sub
 
-    Private Sub HandleModuleSelection(sender As Object, e As EventArgs) Handles Button1.Click, cmdRegularizacion.Click
+    Private Sub OpenRegularization(sender As Object, e As EventArgs) Handles Button1.Click, cmdRegularizacion.Click
         ' The expiry check runs before the permission check, so an expired module shows its notice
         ' even to employees without permission.
         If _expiryStatus = CInt(1) Then

@@ -5,7 +5,7 @@ Imports Utilidades.cCadenas
 Partial Public Class frmStockBase
     Inherits System.Windows.Forms.Form
 
-    Private _components As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents cmdYoutube As Button
     Friend WithEvents lblObservaciones As Label
     Friend WithEvents txtObservaciones As TextBox
